@@ -13,7 +13,7 @@ Module Main
         For Each commandLine As String In My.Application.CommandLineArgs
             ' Only the prefix match ignores case; the value keeps its case, and a later matching
             ' argument overrides an earlier one.
-            If commandLine.ToLower.StartsWith(TagParameters) Then
+            If commandLine.ToLowerInvariant.StartsWith(TagParameters) Then
                 Tag = commandLine.Remove(0, TagParameters.Length)
             ElseIf commandLine.ToLower.StartsWith(SideIdParameter) Then
                 Side_Id = commandLine.Remove(0, SideIdParameter.Length)

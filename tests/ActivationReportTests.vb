@@ -31,6 +31,9 @@ Public Class ActivationReportTests
             New ProcessStartInfo("unshare", "-m sh -c ""mount --bind $0 /etc/hosts && exec mono $@"" " & Path.Combine(Bin, "hosts") & " " & command),
             New ProcessStartInfo("mono", command))
         start.UseShellExecute = False
+        ' In a Turkish culture, where "I".ToLower() is a dotless "ı", so that an upper-case "/I=" tests
+        ' that the prefix match ignores case there too.
+        start.EnvironmentVariables("LANG") = "tr_TR.UTF-8"
         start.RedirectStandardOutput = True
         start.RedirectStandardError = True
         Using program As Process = Process.Start(start)
