@@ -3,7 +3,7 @@ Imports System.Net.NetworkInformation
 
 Module Main
     Sub Main()
-        Dim TagParameters As String = "/i="
+        Dim TagParameter As String = "/i="
         Dim SideIdParameter As String = "/t="
         Dim Ping As Boolean
 
@@ -13,8 +13,8 @@ Module Main
         For Each commandLine As String In My.Application.CommandLineArgs
             ' Only the prefix match ignores case; the value keeps its case, and a later matching
             ' argument overrides an earlier one.
-            If commandLine.ToLowerInvariant.StartsWith(TagParameters) Then
-                Tag = commandLine.Remove(0, TagParameters.Length)
+            If commandLine.ToLowerInvariant.StartsWith(TagParameter) Then
+                Tag = commandLine.Remove(0, TagParameter.Length)
             ElseIf commandLine.ToLower.StartsWith(SideIdParameter) Then
                 Side_Id = commandLine.Remove(0, SideIdParameter.Length)
             End If
