@@ -59,10 +59,9 @@ Module Main
                 Dim Processor As String = ""
                 Dim Universal_Time As String = ""
                 Dim Local_Time As String = ""
-                Dim statusCode As String = Side_Id
                 Dim Info As String = ""
                 Dim ws As New lansaLorWebServices.Activation
-                ws.UpdateInstallOrUninstallStatus(MacAddress, Universal_Time, Local_Time, OS_Language, OS_Version, MachineName, Info, Disk_Size, Available_Disk_Size, Memory_Size, Processor, ID, OS, statusCode, Tag)
+                ws.UpdateInstallOrUninstallStatus(MacAddress, Universal_Time, Local_Time, OS_Language, OS_Version, MachineName, Info, Disk_Size, Available_Disk_Size, Memory_Size, Processor, ID, OS, Side_Id, Tag)
                 ws.Dispose()
             End If
         Catch ex As Exception
