@@ -1255,4 +1255,130 @@ Namespace lansaLorWebServices
         End Property
     End Class
     
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.5483"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class GetActivationRecordCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        ''' <summary>
+        ''' This holds the call's return values in order, and only element 0 is read. The
+        ''' constructor sets it once and nothing here changes it.
+        ''' </summary>
+        Private results() As Object
+        
+        ''' <summary>
+        ''' Being Friend, only code in this assembly can create these args. userState comes back
+        ''' unchanged as UserState, so one handler can tell overlapping calls apart.
+        ''' </summary>
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            ' The base class keeps exception and cancelled, and those two values decide what
+            ' RaiseExceptionIfNecessary throws.
+            MyBase.New(exception, cancelled, userState)
+            ' This stores the array reference itself, not a copy, so later changes to that array
+            ' by whoever built it show through Result.
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As System.Data.DataTable
+            Get
+                ' This must run before the index on the next line. On a failed call it throws
+                ' TargetInvocationException with Error as its InnerException, and on a cancelled
+                ' call it throws InvalidOperationException, so a failed or cancelled call never
+                ' reaches results(0). The check repeats on every read of Result.
+                Me.RaiseExceptionIfNecessary
+                ' CType of Nothing gives Nothing, so Result can be Nothing when no table comes
+                ' back. An element that is not a DataTable throws InvalidCastException.
+                Return CType(Me.results(0),System.Data.DataTable)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.5483"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class GetActivationRecordByProductIDCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        ''' <summary>
+        ''' This works the same way as in GetActivationRecordCompletedEventArgs: only element 0 is
+        ''' read, as a DataTable.
+        ''' </summary>
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As System.Data.DataTable
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' A Nothing element gives a Nothing table here as well, so check for Nothing
+                ' before reading rows.
+                Return CType(Me.results(0),System.Data.DataTable)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.5483"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class GenerateMobileActivationCodeCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        ''' <summary>
+        ''' Only element 0 is read, and it is read as a String.
+        ''' </summary>
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' A Nothing element comes back as Nothing, so use String.IsNullOrEmpty rather than
+                ' comparing with a literal. A non-string element throws InvalidCastException.
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+    End Class
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.5483"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class IsActivationCodeCorrectGenCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        ''' <summary>
+        ''' Only element 0 is read, and it is read as a String.
+        ''' </summary>
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        '''<remarks/>
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' The string is returned as is, with no trimming or parsing, and Nothing passes
+                ' straight through.
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+    End Class
+    
 End Namespace
