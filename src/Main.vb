@@ -15,7 +15,7 @@ Module Main
             ' argument overrides an earlier one.
             If commandLine.ToLowerInvariant.StartsWith(TagParameter) Then
                 Tag = commandLine.Remove(0, TagParameter.Length)
-            ElseIf commandLine.ToLower.StartsWith(SideIdParameter) Then
+            ElseIf commandLine.ToLowerInvariant.StartsWith(SideIdParameter) Then
                 Side_Id = commandLine.Remove(0, SideIdParameter.Length)
             End If
         Next commandLine
